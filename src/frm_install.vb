@@ -28,7 +28,7 @@ Public Class frm_install
             lbl_status.Text = "Scriptdateien werden heruntergeladen"
 
             'Download Skript
-            webClient.DownloadFile("https://cad-tools.example/Download/Toolbox/Schraubenverbindung/Schraubenverbindung.zip", Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\tmp\Schraubenverbindung.zip")
+            webClient.DownloadFile(ConfigurationManager.AppSettings("DownloadUrl"), Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\tmp\Schraubenverbindung.zip")
             prB_Installation.Value = 30
             lbl_status.Text = "Variabeln werden definiert"
             Dim tmp_dir As String = Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\tmp"
@@ -103,8 +103,8 @@ Public Class frm_install
     End Sub
 
     Private Sub btn_abbrechen_Click(sender As Object, e As EventArgs) Handles btn_abbrechen.Click
-        GlobalVariables.aborted = True
         GlobalVariables.cancelSure = MessageBox.Show("Möchten Sie die installation abbrechen?" & vbCrLf & "Die Änderungen werden erst nach der Installation rückgängig gemacht!", "Abbrechen?", MessageBoxButtons.OKCancel, MessageBoxIcon.Information)
+        GlobalVariables.aborted = (GlobalVariables.cancelSure = MsgBoxResult.Ok)
 
     End Sub
 

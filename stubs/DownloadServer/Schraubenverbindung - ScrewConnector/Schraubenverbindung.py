@@ -1,0 +1,1 @@
+# Placeholder script of the sample package that the download server stand-in serves.
