@@ -30,6 +30,14 @@ Public MustInherit Class FormsTest
         GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, {EventArgs.Empty})
     End Sub
 
+    ''' <summary>Consents and goes on from the welcome window, as a user reaches the install screen.</summary>
+    Protected Shared Function OpenInstallScreen() As frm_install
+        Forms.Form1.Show()
+        Click(Forms.Form1.chB_haftung)
+        Forms.Form1.btn_weiter.PerformClick()
+        Return Forms.frm_install
+    End Function
+
     ''' <summary>Runs the action and answers the message box that it shows with the named button; returns the box's caption.</summary>
     Protected Shared Function Answer(button As String, action As Action) As String
         Dim caption As String = Nothing

@@ -2,14 +2,6 @@
 Public Class InstallTests
     Inherits FormsTest
 
-    ''' <summary>Consents and goes on from the welcome window, as a user reaches the install screen.</summary>
-    Private Shared Function OpenInstallScreen() As frm_install
-        Forms.Form1.Show()
-        Click(Forms.Form1.chB_haftung)
-        Forms.Form1.btn_weiter.PerformClick()
-        Return Forms.frm_install
-    End Function
-
     <Fact>
     Public Sub Install_UnpacksServedPackageIntoLibrary()
         Directory.CreateDirectory(Library)

@@ -40,13 +40,10 @@ Public Class WelcomeTests
 
     <Fact>
     Public Sub Weiter_ShowsInstallScreen()
-        Dim welcome = Forms.Form1
-        welcome.Show()
-        Click(welcome.chB_haftung)
-        welcome.btn_weiter.PerformClick()
-        Assert.False(welcome.Visible)
-        Assert.True(Forms.frm_install.Visible)
-        Assert.Equal("", Forms.frm_install.lbl_status.Text)
+        Dim install = OpenInstallScreen()
+        Assert.False(Forms.Form1.Visible)
+        Assert.True(install.Visible)
+        Assert.Equal("", install.lbl_status.Text)
     End Sub
 
     <Fact>
