@@ -29,6 +29,7 @@ Public Class frm_install
 
             'Download Skript
             webClient.DownloadFile(ConfigurationManager.AppSettings("DownloadUrl"), Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\tmp\Schraubenverbindung.zip")
+            webClient.Dispose()
             prB_Installation.Value = 30
             lbl_status.Text = "Variabeln werden definiert"
             Dim tmp_dir As String = Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\tmp"
@@ -41,6 +42,7 @@ Public Class frm_install
                 lbl_status.Text = "Installationsverzeichnis existiert nicht"
                 MessageBox.Show("Installation Fehlgeschlagen! Bitte überprüfen Sie Ihre Alibre Installation", "Installation Fehlgeschlagen!", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 prB_Installation.ForeColor = Color.Red
+                File.Delete(tmp_screw)
                 prB_Installation.Value = 100
                 lbl_status.Text = "Installationsverzeichnis existiert nicht, Installation abgebrochen"
                 Exit Sub
