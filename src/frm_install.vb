@@ -99,7 +99,7 @@ Public Class frm_install
         End If
     End Sub
 
-    Private Sub btn_weiter_Click(sender As Object, e As EventArgs) Handles btn_installation.Click
+    Private Sub btn_installation_Click(sender As Object, e As EventArgs) Handles btn_installation.Click
         install()
 
     End Sub
